@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents TextBoxX_F5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxX_F4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxX_F2 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxX_F3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxX_F1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents ButtonX_Save As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents GroupPanel2 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents GroupPanel3 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents TB_Location As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TB_User As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TB_Type As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents DataGridViewX1 As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents BindingNavigatorEx1 As DevComponents.DotNetBar.Controls.BindingNavigatorEx
+    Friend WithEvents BindingNavigatorAddNewItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorCountItem As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents BindingNavigatorDeleteItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorMoveFirstItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorMovePreviousItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorPositionItem As DevComponents.DotNetBar.TextBoxItem
+    Friend WithEvents BindingNavigatorMoveNextItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BindingNavigatorMoveLastItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem5 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_StartSql As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_Exit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_Data As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem6 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_XlsExportTab As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_XlsExportSemik As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_XmlExport As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_PagePreview As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_TablePrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents dgv1 As System.Windows.Forms.DataGridView
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents ButtonItem_Extras As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_DebugMode As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_LogFile As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem3 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem8 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_ServiceOpenIni As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_ServiceDelIni As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_Setup As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem7 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BT_Info As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LBVersion As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ReflectionLabel1 As DevComponents.DotNetBar.Controls.ReflectionLabel
+End Class
