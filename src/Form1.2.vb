@@ -21,12 +21,12 @@ Partial Public Class Form1
     ''' This holds Nothing, not an empty string, until something assigns it.
     ''' </summary>
     Public Shared Erfassungstyp As String
-    Private Shared FileSerialNo As String = "AESK578.DAT"
+    Friend Shared FileSerialNo As String = "AESK578.DAT"
     ''' <summary>
     ''' As a .NET standard numeric format, G5 keeps at most five significant digits. For example,
     ''' 1234 gives "1234" and 123456 gives "1.2346E+05".
     ''' </summary>
-    Private Shared FileSerialNoDigits As String = "G5"
+    Friend Shared FileSerialNoDigits As String = "G5"
     'Other Gloabels
     Public Shared Demo_Max As Integer = 12
     ' Sql

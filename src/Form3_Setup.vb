@@ -117,7 +117,7 @@ Public Class Form3_Setup
 
         TextBoxSqlTable.Text = Form1.SQLTable
         ' The Typ box's frame is captioned from the TypID column in the same bracket form.
-        GroupPanel1.Text = "[" & Form1.DataGridViewX1.Columns("TypID").Name & "]: " & Form1.DataGridViewX1.Columns("TypID").HeaderText
+        GroupPanel1.Text = "[" & Form1.DataGridViewX1.Columns("TypId").Name & "]: " & Form1.DataGridViewX1.Columns("TypId").HeaderText
         TextBoxX_Typ.Text = Form1.TB_Type.Text
 
         ' The hotkey boxes edit Form1's button captions directly, and saving copies them back.

@@ -112,6 +112,12 @@ Public Class Form_Add_Wg
         LabelItem_Count.Text = ListBox1.Items.Count.ToString
     End Sub
 
+    Private Sub DeleteSelectedItemsInListbox(ByVal myListBox As ListBox)
+        Do While myListBox.SelectedIndices.Count > 0
+            myListBox.Items.RemoveAt(myListBox.SelectedIndices(0))
+        Loop
+    End Sub
+
     Private Sub ButtonItem_SortAlpha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_SortAlpha.Click
         ListBox1.Sorted = True
         ListBox1.SelectedItem = Nothing ' habe keinen Eintrag markiert.

@@ -1,0 +1,55 @@
+Imports System.Linq
+
+''' <summary>Answers the modal windows (dialogs, message boxes) that a test's action opens.</summary>
+Module Dialogs
+
+    ''' <summary>Runs action; each modal window that opens meanwhile goes to the next answer, in order.
+    ''' Returns the captions of the windows answered; an exception in an event handler fails the call.</summary>
+    Public Function WithAnswers(action As Action, ParamArray answers As Action(Of Form)()) As List(Of String)
+        Dim pending As New Queue(Of Action(Of Form))(answers)
+        Dim seen As New HashSet(Of Form)
+        Dim captions As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If open.Modal AndAlso open.Visible AndAlso open.IsHandleCreated AndAlso pending.Count > 0 AndAlso seen.Add(open) Then
+                        captions.Add(open.Text)
+                        pending.Dequeue()(open)
+                    End If
+                Next
+            End Sub
+        Dim failure As Exception = Nothing
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = If(failure, e.Exception)
+        AddHandler Application.ThreadException, record
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+            RemoveHandler Application.ThreadException, record
+        End Try
+        If failure IsNot Nothing Then Throw New Exception("an event handler failed", failure)
+        Return captions
+    End Function
+
+    ''' <summary>An answer that clicks the window's button with this caption (or closes the window
+    ''' when it has none).</summary>
+    Public Function Press(caption As String) As Action(Of Form)
+        Return Sub(window As Form)
+                   Dim button As Button = FindButton(window, caption)
+                   If button Is Nothing Then window.DialogResult = DialogResult.Cancel Else button.PerformClick()
+               End Sub
+    End Function
+
+    Private Function FindButton(parent As Control, caption As String) As Button
+        For Each child As Control In parent.Controls
+            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = caption Then Return CType(child, Button)
+            Dim found As Button = FindButton(child, caption)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+End Module
