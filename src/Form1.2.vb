@@ -89,4 +89,288 @@ Partial Public Class Form1
     'Erfassungstyp List
     Public Shared GBListeTaetigkeiten As New System.Collections.Specialized.StringCollection()
 
+    'Lizenz
+    Private LicenseValid As Boolean = False
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        GroupPanel1.Text = Class1.t_Benutzereingaben
+        GroupPanel2.Text = Class1.t_Datenmonitor
+        ButtonX_Save.Text = Class1.t_ButtonSave
+        LBVersion.Text = Class1.t_languageLabel & Class1.t_version
+
+        ' Standard-Spaltennamen
+        F1.HeaderText = Class1.t_DefF1
+        F2.HeaderText = Class1.t_DefF2
+        F3.HeaderText = Class1.t_DefF3
+        F4.HeaderText = Class1.t_DefF4
+        F5.HeaderText = Class1.t_DefF5
+        F6.HeaderText = Class1.t_DefF6
+        DT1.HeaderText = Class1.t_DefDT1
+        NUM3.HeaderText = Class1.t_DefNUM3
+        NUM4.HeaderText = Class1.t_DefNUM4
+
+        ReadINIValues()
+        ReadListFile()
+
+        ' DataTable: eine Spalte je Spalte im DataGridView
+        If DataTable_DT1.Columns.Count = 0 Then
+            For Each tmpDgvX As DataGridViewColumn In DataGridViewX1.Columns
+                Select Case tmpDgvX.Name
+                    Case "TimeStamp", "DT1", "DT2"
+                        DataTable_DT1.Columns.Add(tmpDgvX.DataPropertyName, GetType(DateTime))
+                    Case "NUM1", "NUM2", "NUM3", "NUM4"
+                        DataTable_DT1.Columns.Add(tmpDgvX.DataPropertyName, GetType(Double))
+                    Case Else
+                        DataTable_DT1.Columns.Add(tmpDgvX.DataPropertyName, GetType(String))
+                End Select
+            Next
+        End If
+        DataGridViewX1.AutoGenerateColumns = False
+        BindingSource1.DataSource = DataTable_DT1
+        DataGridViewX1.DataSource = BindingSource1
+
+        CheckLabels()
+    End Sub
+
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Dim mylic As New ClassLicense20
+        LicenseValid = mylic.CheckLicenseFile
+        PanelDemo.Visible = Not LicenseValid
+
+        If LoggingSoftwareStartStop Then SaveRecord("Software Start")
+    End Sub
+
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If LoggingSoftwareStartStop Then SaveRecord("Software Stop")
+    End Sub
+
+    ''' <summary>
+    ''' Labels and inputs follow the grid's column headers and visibility.
+    ''' </summary>
+    Friend Sub CheckLabels()
+        Form3_Setup.CheckLabelText("F1", Label_F1, TextBoxX_F1)
+        Form3_Setup.CheckLabelText("F2", Label_F2, TextBoxX_F2)
+        Form3_Setup.CheckLabelText("F3", Label_F3, TextBoxX_F3)
+        Form3_Setup.CheckLabelText("F4", Label_F4, TextBoxX_F4)
+        Form3_Setup.CheckLabelText("F5", Label_F5, TextBoxX_F5)
+        Form3_Setup.CheckLabelText("F6", Label_F6, TextBoxX_F6)
+        Form3_Setup.CheckLabelText("NUM1", LB_NUM1, TB_NUM1)
+        Form3_Setup.CheckLabelText("NUM2", LB_NUM2, TB_NUM2)
+        Form3_Setup.CheckLabelText("NUM3", LB_NUM3, TB_NUM3)
+        Form3_Setup.CheckLabelText("NUM4", LB_NUM4, TB_NUM4)
+
+        LB_DT1.Text = DT1.HeaderText
+        LB_DT1.Enabled = DT1.Visible
+        DateTimeInput_DT1.Enabled = DT1.Visible
+        LB_DT2.Text = DT2.HeaderText
+        LB_DT2.Enabled = DT2.Visible
+        DateTimeInput_DT2.Enabled = DT2.Visible
+    End Sub
+
+    ''' <summary>
+    ''' Liest die Datei, die Form3_Setup.SaveINIValues schreibt. Fehlt sie, bleiben die Standardwerte.
+    ''' </summary>
+    Private Sub ReadINIValues()
+        If Not IO.File.Exists(gb_FileConfigName) Then Exit Sub
+
+        For Each line As String In IO.File.ReadAllLines(gb_FileConfigName)
+            Dim pos As Integer = line.IndexOf(": ")
+            If pos < 0 Then Continue For
+            Dim myValue As String = line.Substring(pos + 2)
+
+            Select Case line.Substring(0, pos)
+                Case "COLUMN"
+                    ' DisplayIndex:Name:HeaderText:Visible:Width
+                    Dim teile() As String = myValue.Split(":"c)
+                    Dim tmpDgvX As DataGridViewColumn = DataGridViewX1.Columns(teile(1))
+                    tmpDgvX.DisplayIndex = CInt(teile(0))
+                    tmpDgvX.HeaderText = String.Join(":", teile, 2, teile.Length - 4)
+                    tmpDgvX.Visible = CBool(teile(teile.Length - 2))
+                    tmpDgvX.Width = CInt(teile(teile.Length - 1))
+                Case "HoldValues_F1" : HoldValues_F1 = CBool(myValue)
+                Case "HoldValues_F2" : HoldValues_F2 = CBool(myValue)
+                Case "HoldValues_F3" : HoldValues_F3 = CBool(myValue)
+                Case "HoldValues_F4" : HoldValues_F4 = CBool(myValue)
+                Case "HoldValues_F5" : HoldValues_F5 = CBool(myValue)
+                Case "HoldValues_F6" : HoldValues_F6 = CBool(myValue)
+                Case "HoldValues_DT1" : HoldValues_DT1 = CBool(myValue)
+                Case "HoldValues_DT2" : HoldValues_DT2 = CBool(myValue)
+                Case "HoldValues_NUM1" : HoldValues_NUM1 = CBool(myValue)
+                Case "HoldValues_NUM2" : HoldValues_NUM2 = CBool(myValue)
+                Case "HoldValues_NUM3" : HoldValues_NUM3 = CBool(myValue)
+                Case "HoldValues_NUM4" : HoldValues_NUM4 = CBool(myValue)
+                Case "SQLTable" : SQLTable = myValue
+                Case "SQLFieldName_Date" : SQLFieldName_Date = myValue
+                Case "SQLFieldName_User" : SQLFieldname_User = myValue
+                Case "SQLFieldName_Typ" : SQLFieldName_Typ = myValue
+                Case "SQLFieldMachineLocation" : SQLFieldName_MachineLocation = myValue
+                Case "SQLFieldName_F1" : SQLFieldname_F1 = myValue
+                Case "SQLFieldName_F2" : SQLFieldname_F2 = myValue
+                Case "SQLFieldName_F3" : SQLFieldname_F3 = myValue
+                Case "SQLFieldName_F4" : SQLFieldname_F4 = myValue
+                Case "SQLFieldName_F5" : SQLFieldname_F5 = myValue
+                Case "SQLFieldName_F6" : SQLFieldname_F6 = myValue
+                Case "SQLFieldName_DT1" : SQLFieldname_DT1 = myValue
+                Case "SQLFieldName_DT2" : SQLFieldname_DT2 = myValue
+                Case "SQLFieldName_NUM1" : SQLFieldname_NUM1 = myValue
+                Case "SQLFieldName_NUM2" : SQLFieldname_NUM2 = myValue
+                Case "SQLFieldName_NUM3" : SQLFieldname_NUM3 = myValue
+                Case "SQLFieldName_NUM4" : SQLFieldname_NUM4 = myValue
+                Case "LoggingSoftwareStartStop" : LoggingSoftwareStartStop = CBool(myValue)
+                Case "Hotkey1" : ButtonX1.Text = myValue
+                Case "Hotkey2" : ButtonX2.Text = myValue
+                Case "Hotkey3" : ButtonX3.Text = myValue
+                Case "Hotkey4" : ButtonX4.Text = myValue
+                Case "Hotkey5" : ButtonX5.Text = myValue
+                Case "Hotkey6" : ButtonX6.Text = myValue
+                Case "Hotkey7" : ButtonX7.Text = myValue
+                Case "Hotkey8" : ButtonX8.Text = myValue
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Die Liste der Tätigkeiten steht in der Datei, die Form_Add_Wg anzeigt, ein Eintrag je Zeile.
+    ''' </summary>
+    Private Sub ReadListFile()
+        Dim myListFile As String = LabelItem_DataFile.Text & ".conf"
+        If IO.File.Exists(myListFile) Then
+            GBListeTaetigkeiten.Clear()
+            GBListeTaetigkeiten.AddRange(IO.File.ReadAllLines(myListFile))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Erfasst einen Datensatz mit dem Erfassungstyp myTyp aus den Eingaben.
+    ''' </summary>
+    Private Sub SaveRecord(ByVal myTyp As String)
+        If Not LicenseValid AndAlso DataTable_DT1.Rows.Count >= Demo_Max Then
+            MessageBox.Show(Label3.Text & vbNewLine & "Max. " & Demo_Max, "Demo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+
+        Erfassungstyp = myTyp
+        Dim myRow As DataRowView = BindingSource1.AddNew()
+        myRow("TimeStamp") = Now
+        myRow("User") = TB_User.Text
+        myRow("TypId") = Erfassungstyp
+        myRow("MachineLocation") = TB_Location.Text
+        myRow("F1") = TextBoxX_F1.Text
+        myRow("F2") = TextBoxX_F2.Text
+        myRow("F3") = TextBoxX_F3.Text
+        myRow("F4") = TextBoxX_F4.Text
+        myRow("F5") = TextBoxX_F5.Text
+        myRow("F6") = TextBoxX_F6.Text
+        myRow("DT1") = DateTimeInput_DT1.Value
+        myRow("DT2") = DateTimeInput_DT2.Value
+        myRow("NUM1") = NumValue(TB_NUM1.Text)
+        myRow("NUM2") = NumValue(TB_NUM2.Text)
+        myRow("NUM3") = NumValue(TB_NUM3.Text)
+        myRow("NUM4") = NumValue(TB_NUM4.Text)
+        myRow.EndEdit()
+        BindingSource1.ResetBindings(False)
+
+        If Not HoldValues_F1 Then TextBoxX_F1.Text = ""
+        If Not HoldValues_F2 Then TextBoxX_F2.Text = ""
+        If Not HoldValues_F3 Then TextBoxX_F3.Text = ""
+        If Not HoldValues_F4 Then TextBoxX_F4.Text = ""
+        If Not HoldValues_F5 Then TextBoxX_F5.Text = ""
+        If Not HoldValues_F6 Then TextBoxX_F6.Text = ""
+        If Not HoldValues_DT1 Then DateTimeInput_DT1.Value = Now
+        If Not HoldValues_DT2 Then DateTimeInput_DT2.Value = Now
+        If Not HoldValues_NUM1 Then TB_NUM1.Text = ""
+        If Not HoldValues_NUM2 Then TB_NUM2.Text = ""
+        If Not HoldValues_NUM3 Then TB_NUM3.Text = ""
+        If Not HoldValues_NUM4 Then TB_NUM4.Text = ""
+
+        If OpenMode = OpenSql Then Modul_SQL.InsertSQLValue_DRV(myRow)
+    End Sub
+
+    ''' <summary>
+    ''' Zahl mit Dezimalkomma; leer = DBNull.
+    ''' </summary>
+    Private Function NumValue(ByVal myText As String) As Object
+        Dim myNumber As Double
+        If Double.TryParse(myText, Globalization.NumberStyles.Float, Globalization.CultureInfo.GetCultureInfo("de-DE"), myNumber) Then Return myNumber
+        Return DBNull.Value
+    End Function
+
+    Private Sub ButtonX_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX_Save.Click
+        SaveRecord(TB_Type.Text)
+    End Sub
+
+    Private Sub ButtonX_Hotkey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click, ButtonX2.Click, ButtonX3.Click, ButtonX4.Click, ButtonX5.Click, ButtonX6.Click, ButtonX7.Click, ButtonX8.Click
+        If String.IsNullOrEmpty(sender.Text) Then Exit Sub
+        SaveRecord(sender.Text)
+    End Sub
+
+    Private Sub TB_NUM_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TB_NUM1.KeyPress, TB_NUM2.KeyPress, TB_NUM3.KeyPress, TB_NUM4.KeyPress
+        If Not (Char.IsDigit(e.KeyChar) OrElse e.KeyChar = ","c OrElse e.KeyChar = ControlChars.Back) Then e.Handled = True
+    End Sub
+
+    ''' <summary>
+    ''' Tastatur: Form_Input_Box mit dem Label des Feldes und seinem Text.
+    ''' </summary>
+    Private Sub Keypad_ButtonCustomClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxX_F1.ButtonCustomClick, TextBoxX_F2.ButtonCustomClick, TextBoxX_F3.ButtonCustomClick, TextBoxX_F4.ButtonCustomClick, TextBoxX_F5.ButtonCustomClick, TextBoxX_F6.ButtonCustomClick, TB_NUM1.ButtonCustomClick, TB_NUM2.ButtonCustomClick, TB_NUM3.ButtonCustomClick, TB_NUM4.ButtonCustomClick
+        Dim myLabel As Control = GroupPanel1.Controls(sender.Name.Replace("TextBoxX_", "Label_").Replace("TB_", "LB_"))
+        Dim myInputForm As New Form_Input_Box
+        sender.Text = myInputForm.start(myLabel.Text, sender.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Auswahl aus der Liste der Tätigkeiten.
+    ''' </summary>
+    Private Sub List_ButtonCustom2Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxX_F1.ButtonCustom2Click, TextBoxX_F2.ButtonCustom2Click, TextBoxX_F3.ButtonCustom2Click, TextBoxX_F4.ButtonCustom2Click, TextBoxX_F5.ButtonCustom2Click, TextBoxX_F6.ButtonCustom2Click
+        Dim mySelect As New Form_SelectWg
+        For Each Item As String In GBListeTaetigkeiten
+            mySelect.ListBox1.Items.Add(Item)
+        Next
+        If mySelect.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso mySelect.ListBox1.SelectedIndex >= 0 Then
+            sender.Text = mySelect.ListBox1.SelectedItem
+        End If
+    End Sub
+
+    Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
+        MessageBox.Show(Screen.PrimaryScreen.Bounds.Width & " x " & Screen.PrimaryScreen.Bounds.Height, ButtonItem1.Text)
+    End Sub
+
+    Private Sub BT_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Exit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BT_Setup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Setup.Click
+        Dim mySetup As New Form3_Setup
+        mySetup.ShowDialog()
+    End Sub
+
+    Private Sub BT_ServiceOpenIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_ServiceOpenIni.Click
+        ' Mono (Debian) never hands a folder to the desktop's opener itself, so the opener is named.
+        Process.Start("xdg-open", IO.Path.GetDirectoryName(gb_FileConfigName.Replace("\", IO.Path.DirectorySeparatorChar)))
+    End Sub
+
+    Private Sub BT_ServiceDelIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_ServiceDelIni.Click
+        If MessageBox.Show(gb_FileConfigName, BT_ServiceDelIni.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            IO.File.Delete(gb_FileConfigName)
+        End If
+    End Sub
+
+    Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem4.Click
+        Dim myList As New Form_Add_Wg
+        myList.FormStartTextTemplate(ButtonItem4.Text)
+        If myList.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        Try
+            Dim lines(GBListeTaetigkeiten.Count - 1) As String
+            GBListeTaetigkeiten.CopyTo(lines, 0)
+            IO.File.WriteAllLines(myList.FileName_Show, lines)
+        Catch ex As Exception
+            MessageBox.Show(Class1.t_Conf_Schreibfehler & vbNewLine & ex.Message, myList.FileName_Show, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub BT_Info_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Info.Click
+        Dim myAbout As New FormAbout
+        myAbout.ShowDialog()
+    End Sub
+
 End Class

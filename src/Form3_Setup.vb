@@ -239,6 +239,7 @@ Public Class Form3_Setup
         Form1.ButtonX7.Text = TB_Hotkey7.Text
         Form1.ButtonX8.Text = TB_Hotkey8.Text
 
+        Form1.CheckLabels()
 
         ' If the user declines the overwrite or the file cannot be opened, Form1 keeps the new
         ' values for this session, but nothing is written to disk.
@@ -366,7 +367,7 @@ Public Class Form3_Setup
     ''' Takes a label's text from the column's header. The label and text box are enabled only while
     ''' the column is visible, and the text box is cleared when the column is hidden.
     ''' </summary>
-    Private Sub CheckLabelText(ByVal ColString As String, ByVal myLabel As LabelX, ByVal myTB As TextBox)
+    Friend Shared Sub CheckLabelText(ByVal ColString As String, ByVal myLabel As LabelX, ByVal myTB As TextBox)
 
         myLabel.Text = Form1.DataGridViewX1.Columns(ColString).HeaderText
         myLabel.Enabled = Form1.DataGridViewX1.Columns(ColString).Visible

@@ -22,16 +22,14 @@ Namespace DevComponents.DotNetBar
         Protected Overrides Sub InsertItem(index As Integer, item As BaseItem)
             MyBase.InsertItem(index, item)
             item.Parent = Me
-            Sync()
+            target.Add(item.StripItem)
+            If item.BeginGroup Then BeginGroup(item)
         End Sub
 
-        ''' <summary>Lays the strip out anew, with a separator before each item that begins a group.</summary>
-        Friend Sub Sync()
-            target.Clear()
-            For Each item As BaseItem In Me
-                If item.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator)
-                target.Add(item.StripItem)
-            Next
+        ''' <summary>Puts a separator before an item that begins a group.</summary>
+        Friend Sub BeginGroup(item As BaseItem)
+            Dim position As Integer = target.IndexOf(item.StripItem)
+            If position > 0 Then target.Insert(position, New ToolStripSeparator)
         End Sub
     End Class
 
@@ -98,7 +96,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Boolean)
                 group = value
-                If Parent IsNot Nothing Then Parent.Sync()
+                If value AndAlso Parent IsNot Nothing Then Parent.BeginGroup(Me)
             End Set
         End Property
     End Class
@@ -152,9 +150,11 @@ Namespace DevComponents.DotNetBar
     Public Class TextBoxItem
         Inherits BaseItem
         Public Property WatermarkColor As Color
+        Public Property TextAlign As HorizontalAlignment
+        Public Property TextBoxWidth As Integer
 
         Public Sub New()
-            MyBase.New(New ToolStripTextBox)
+            MyBase.New(New ToolStripLabel)
         End Sub
 
         Public Property AccessibleName As String
@@ -163,24 +163,6 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As String)
                 StripItem.AccessibleName = value
-            End Set
-        End Property
-
-        Public Property TextAlign As HorizontalAlignment
-            Get
-                Return CType(StripItem, ToolStripTextBox).TextBox.TextAlign
-            End Get
-            Set(value As HorizontalAlignment)
-                CType(StripItem, ToolStripTextBox).TextBox.TextAlign = value
-            End Set
-        End Property
-
-        Public Property TextBoxWidth As Integer
-            Get
-                Return StripItem.Width
-            End Get
-            Set(value As Integer)
-                StripItem.Width = value
             End Set
         End Property
     End Class

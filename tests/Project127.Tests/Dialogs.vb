@@ -15,7 +15,10 @@ Module Dialogs
                 For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If open.Modal AndAlso open.Visible AndAlso open.IsHandleCreated AndAlso pending.Count > 0 AndAlso seen.Add(open) Then
                         captions.Add(open.Text)
-                        pending.Dequeue()(open)
+                        Dim answer As Action(Of Form) = pending.Dequeue()
+                        Dim window As Form = open
+                        ' After the tick returns, so that the windows this answer opens get answered too.
+                        window.BeginInvoke(Sub() answer(window))
                     End If
                 Next
             End Sub
@@ -41,6 +44,16 @@ Module Dialogs
                    Dim button As Button = FindButton(window, caption)
                    If button Is Nothing Then window.DialogResult = DialogResult.Cancel Else button.PerformClick()
                End Sub
+    End Function
+
+    ''' <summary>The main window as the program creates it (the default instance), shown, with no
+    ''' records.</summary>
+    Public Function ShownMainWindow() As Form1
+        Dim main As Form1 = Global.Project127.My.MyProject.Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        Form1.DataTable_DT1.Rows.Clear()
+        Return main
     End Function
 
     Private Function FindButton(parent As Control, caption As String) As Button
