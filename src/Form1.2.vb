@@ -373,4 +373,112 @@ Partial Public Class Form1
         myAbout.ShowDialog()
     End Sub
 
+    Private Sub BT_XlsExportTab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_XlsExportTab.Click
+        ExportGrid(vbTab, "xls")
+    End Sub
+
+    Private Sub BT_XlsExportSemik_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_XlsExportSemik.Click
+        ExportGrid(";", "csv")
+    End Sub
+
+    ''' <summary>
+    ''' Datenmonitor in eine Datei: sichtbare Spalten, Kopfzeile, dann eine Zeile je Datensatz.
+    ''' </summary>
+    Private Sub ExportGrid(ByVal myDelimiter As String, ByVal myExtension As String)
+        Dim mySaveDialog As New SaveFileDialog
+        mySaveDialog.Filter = myExtension.ToUpper & "|*." & myExtension
+        mySaveDialog.FileName = IO.Path.ChangeExtension(LabelItem_DataFile.Text, myExtension)
+        If mySaveDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        Dim myColumns As List(Of DataGridViewColumn) = VisibleColumns()
+        Using objStreamWriter As New IO.StreamWriter(mySaveDialog.FileName)
+            objStreamWriter.WriteLine(String.Join(myDelimiter, From col In myColumns Select col.HeaderText))
+            For Each myRow As DataGridViewRow In DataGridViewX1.Rows
+                objStreamWriter.WriteLine(String.Join(myDelimiter, From col In myColumns Select myRow.Cells(col.Index).FormattedValue))
+            Next
+        End Using
+        MessageBox.Show(Class1.t_Datengespeichert & mySaveDialog.FileName, Class1.t_xlsspeichern)
+    End Sub
+
+    Private Function VisibleColumns() As List(Of DataGridViewColumn)
+        Return (From col As DataGridViewColumn In DataGridViewX1.Columns Where col.Visible Order By col.DisplayIndex).ToList
+    End Function
+
+    Private Sub BT_XmlExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_XmlExport.Click
+        Dim mySaveDialog As New SaveFileDialog
+        mySaveDialog.Filter = "XML|*.xml"
+        mySaveDialog.FileName = LabelItem_DataFile.Text
+        If mySaveDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        DataSet_DS1.WriteXml(mySaveDialog.FileName)
+        MessageBox.Show(Class1.t_Datengespeichert & mySaveDialog.FileName, BT_XmlExport.Text)
+    End Sub
+
+    Private Sub BT_PagePreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_PagePreview.Click
+        Dim myPreview As New PrintPreviewDialog
+        myPreview.Document = PrintDocument1
+        myPreview.ShowDialog()
+    End Sub
+
+    Private Sub BT_TablePrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_TablePrint.Click
+        Dim myPrintDialog As New PrintDialog
+        myPrintDialog.Document = PrintDocument1
+        If myPrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then PrintDocument1.Print()
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        DruckQuelleDGV = DataGridViewX1
+        DruckHeader = Me.Text & "   " & Now.ToString
+        oStringFormat = New StringFormat
+        oStringFormat.LineAlignment = StringAlignment.Center
+        oStringFormat.Trimming = StringTrimming.EllipsisCharacter
+        nTotalWidth = 0
+        For Each col As DataGridViewColumn In VisibleColumns()
+            nTotalWidth += col.Width
+        Next
+        nRowPos = 0
+        nPageNo = 1
+    End Sub
+
+    ''' <summary>
+    ''' Eine Seite: Kopf, Spaltenköpfe, dann so viele Zeilen wie passen; der Rest auf die nächste Seite.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim myColumns As List(Of DataGridViewColumn) = VisibleColumns()
+        Dim myFont As Font = DruckQuelleDGV.Font
+        Dim nHeight As Integer = myFont.Height + 8
+        Dim nTop As Integer = e.MarginBounds.Top
+        NewPage = True
+
+        e.Graphics.DrawString(DruckHeader & "   " & nPageNo, New Font(myFont, FontStyle.Bold), Brushes.Black, e.MarginBounds.Left, nTop)
+        nTop += nHeight * 2
+
+        Do
+            Dim nLeft As Single = e.MarginBounds.Left
+            For Each col As DataGridViewColumn In myColumns
+                Dim nWidth As Single = CSng(col.Width / nTotalWidth * e.MarginBounds.Width)
+                Dim myCell As New RectangleF(nLeft, nTop, nWidth, nHeight)
+                e.Graphics.DrawRectangle(Pens.Black, nLeft, nTop, nWidth, nHeight)
+                If NewPage Then
+                    e.Graphics.DrawString(col.HeaderText, myFont, Brushes.Black, myCell, oStringFormat)
+                Else
+                    e.Graphics.DrawString(CStr(DruckQuelleDGV.Rows(nRowPos).Cells(col.Index).FormattedValue), myFont, Brushes.Black, myCell, oStringFormat)
+                End If
+                nLeft += nWidth
+            Next
+            If NewPage Then NewPage = False Else nRowPos += 1
+            nTop += nHeight
+
+            If nRowPos >= DruckQuelleDGV.Rows.Count Then
+                e.HasMorePages = False
+                Exit Sub
+            End If
+            If nTop + nHeight > e.MarginBounds.Bottom Then
+                nPageNo += 1
+                e.HasMorePages = True
+                Exit Sub
+            End If
+        Loop
+    End Sub
+
 End Class
