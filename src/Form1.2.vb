@@ -334,6 +334,11 @@ Partial Public Class Form1
         MessageBox.Show(Screen.PrimaryScreen.Bounds.Width & " x " & Screen.PrimaryScreen.Bounds.Height, ButtonItem1.Text)
     End Sub
 
+    Private Sub BT_StartSql_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_StartSql.Click
+        Dim mySqlForm As New Form_SQL1
+        mySqlForm.ShowDialog()
+    End Sub
+
     Private Sub BT_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Exit.Click
         Me.Close()
     End Sub
