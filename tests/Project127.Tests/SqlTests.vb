@@ -121,4 +121,23 @@ Public Class SqlTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub EditSavesTheConnectionFile()
+        Dim main As Form1 = ShownMainWindow()
+        WithAnswers(Sub() main.BT_StartSql.PerformClick(),
+                    Sub(window)
+                        Press("Edit")(window)
+                        window.DialogResult = DialogResult.Cancel
+                    End Sub,
+                    Sub(window)
+                        Dim edit As Form_ChangeINI = CType(window, Form_ChangeINI)
+                        edit.TextBox1.Text = "Data Source=127.0.0.1,1" & vbCrLf & vbCrLf & "Data Source=127.0.0.1,2"
+                        edit.CheckBox_Save.Checked = True
+                        Press("OK")(window)
+                    End Sub,
+                    Press("OK"))
+        Assert.Equal({"Data Source=127.0.0.1,1", "Data Source=127.0.0.1,2"}, File.ReadAllLines(connectionFile))
+        Assert.Equal(Form1.OpenNoDatabase, Form1.OpenMode)
+    End Sub
+
 End Class
