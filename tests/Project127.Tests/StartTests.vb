@@ -66,7 +66,7 @@ Public Class StartTests
         Dim main As Form1 = ShownMainWindow()
         Dim log As String = Path.GetTempFileName()
         Dim savedPath As String = Environment.GetEnvironmentVariable("PATH")
-        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "bin"))
+        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "desktop"))
         Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & savedPath)
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
         Try
