@@ -116,7 +116,7 @@ Public Class Form3_Setup
         CB_HoldNUM4.Checked = Form1.HoldValues_NUM4
 
         TextBoxSqlTable.Text = Form1.SQLTable
-        ' The Typ box's frame is captioned from the TypID column in the same bracket form.
+        ' The Typ box's frame is captioned from the TypId column in the same bracket form.
         GroupPanel1.Text = "[" & Form1.DataGridViewX1.Columns("TypId").Name & "]: " & Form1.DataGridViewX1.Columns("TypId").HeaderText
         TextBoxX_Typ.Text = Form1.TB_Type.Text
 
