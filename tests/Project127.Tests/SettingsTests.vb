@@ -78,16 +78,20 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub ActivityListIsWrittenOnOkAndReadAtStartAndAWriteErrorIsShown()
+    Public Sub ActivityListDeletesIsWrittenOnOkAndReadAtStartAndAWriteErrorIsShown()
         Dim main As Form1 = ShownMainWindow()
         Dim listFile As String = main.LabelItem_DataFile.Text & ".conf"
         File.Delete(listFile)
         Try
             WithAnswers(Sub() main.ButtonItem4.PerformClick(),
                         Sub(window)
-                            CType(window, Form_Add_Wg).ListBox1.Items.AddRange({"Wiegen", "Packen"})
+                            Dim list As Form_Add_Wg = CType(window, Form_Add_Wg)
+                            list.ListBox1.Items.AddRange({"Wiegen", "Weg", "Packen"})
+                            list.ListBox1.SelectedItem = "Weg"
+                            list.ButtonItem_Del.PerformClick()
                             Press("OK")(window)
                         End Sub,
+                        Press("Yes"),
                         Press("OK"))
             Assert.Equal({"Packen", "Wiegen"}, File.ReadAllLines(listFile))
 
