@@ -455,7 +455,7 @@ Partial Public Class Form1
         Dim nTop As Integer = e.MarginBounds.Top
         NewPage = True
 
-        e.Graphics.DrawString(DruckHeader & "   " & nPageNo, New Font(myFont, FontStyle.Bold), Brushes.Black, e.MarginBounds.Left, nTop)
+        DrawText(e.Graphics, DruckHeader & "   " & nPageNo, New Font(myFont, FontStyle.Bold), New RectangleF(e.MarginBounds.Left, nTop, e.MarginBounds.Width, nHeight))
         nTop += nHeight * 2
 
         Do
@@ -465,9 +465,9 @@ Partial Public Class Form1
                 Dim myCell As New RectangleF(nLeft, nTop, nWidth, nHeight)
                 e.Graphics.DrawRectangle(Pens.Black, nLeft, nTop, nWidth, nHeight)
                 If NewPage Then
-                    e.Graphics.DrawString(col.HeaderText, myFont, Brushes.Black, myCell, oStringFormat)
+                    DrawText(e.Graphics, col.HeaderText, myFont, myCell)
                 Else
-                    e.Graphics.DrawString(CStr(DruckQuelleDGV.Rows(nRowPos).Cells(col.Index).FormattedValue), myFont, Brushes.Black, myCell, oStringFormat)
+                    DrawText(e.Graphics, CStr(DruckQuelleDGV.Rows(nRowPos).Cells(col.Index).FormattedValue), myFont, myCell)
                 End If
                 nLeft += nWidth
             Next
@@ -484,6 +484,19 @@ Partial Public Class Form1
                 Exit Sub
             End If
         Loop
+    End Sub
+
+    ''' <summary>
+    ''' Text als Pfad in der Zelle (Seiteneinheit 1/100 Zoll): Monos Druckergrafik setzt DrawString-Text
+    ''' in einem anderen Maßstab als Linien, ein Pfad steht wie die Linien.
+    ''' </summary>
+    Private Sub DrawText(ByVal myGraphics As Graphics, ByVal myText As String, ByVal myFont As Font, ByVal myCell As RectangleF)
+        Using myPath As New Drawing2D.GraphicsPath
+            myPath.AddString(myText, myFont.FontFamily, myFont.Style, myFont.SizeInPoints * 100 / 72, myCell, oStringFormat)
+            myGraphics.SetClip(myCell)
+            myGraphics.FillPath(Brushes.Black, myPath)
+            myGraphics.ResetClip()
+        End Using
     End Sub
 
 End Class
