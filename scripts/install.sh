@@ -5,5 +5,5 @@
 set -euo pipefail
 export DEBIAN_FRONTEND=noninteractive
 apt-get update
-apt-get install -y --no-install-recommends mono-complete xvfb xauth xdotool imagemagick \
+apt-get install -y mono-complete xvfb xauth xdotool imagemagick \
   libsqlite3-0 sqlite3 cups printer-driver-cups-pdf poppler-utils
