@@ -1,5 +1,3 @@
-Imports System.Linq
-
 ''' <summary>Answers the modal windows (dialogs, message boxes) that a test's action opens.</summary>
 Module Dialogs
 
