@@ -346,6 +346,8 @@ Partial Public Class Form1
     Private Sub BT_Setup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Setup.Click
         Dim mySetup As New Form3_Setup
         mySetup.ShowDialog()
+        ' Only now: while the dialog is open, Mono reports every input of this window as disabled.
+        CheckLabels()
     End Sub
 
     Private Sub BT_ServiceOpenIni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_ServiceOpenIni.Click
@@ -421,12 +423,15 @@ Partial Public Class Form1
 
     Private Sub BT_PagePreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_PagePreview.Click
         Dim myPreview As New PrintPreviewDialog
+        ' Mono's print dialog and preview leave their controller on the document; each job starts afresh.
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         myPreview.Document = PrintDocument1
         myPreview.ShowDialog()
     End Sub
 
     Private Sub BT_TablePrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_TablePrint.Click
         Dim myPrintDialog As New PrintDialog
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         myPrintDialog.Document = PrintDocument1
         If myPrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then PrintDocument1.Print()
     End Sub

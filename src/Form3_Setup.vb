@@ -239,7 +239,6 @@ Public Class Form3_Setup
         Form1.ButtonX7.Text = TB_Hotkey7.Text
         Form1.ButtonX8.Text = TB_Hotkey8.Text
 
-        Form1.CheckLabels()
 
         ' If the user declines the overwrite or the file cannot be opened, Form1 keeps the new
         ' values for this session, but nothing is written to disk.

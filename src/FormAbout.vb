@@ -33,7 +33,8 @@ Public Class FormAbout
 
 
     Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start(Class1.t_Website)
+        ' Mono (Debian) never hands a URL to the desktop's opener itself, so the opener is named.
+        System.Diagnostics.Process.Start("xdg-open", Class1.t_Website)
     End Sub
 
  

@@ -54,6 +54,28 @@ Module Dialogs
         Return main
     End Function
 
+    ''' <summary>Runs action with the desktop opener stand-in (stubs/desktop) first on the PATH and
+    ''' returns what it was asked to open.</summary>
+    Public Function OpenedByDesktop(action As Action) As String
+        Dim log As String = Path.GetTempFileName()
+        Dim savedPath As String = Environment.GetEnvironmentVariable("PATH")
+        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "desktop"))
+        Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & savedPath)
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Try
+            action()
+            For i As Integer = 1 To 50
+                If File.ReadAllText(log) <> "" Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Return File.ReadAllText(log).Trim()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", savedPath)
+            Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Nothing)
+            File.Delete(log)
+        End Try
+    End Function
+
     Private Function FindButton(parent As Control, caption As String) As Button
         For Each child As Control In parent.Controls
             If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = caption Then Return CType(child, Button)

@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Public Class OutputTests
 
     Private Shared Function ExportFolder(main As Form1) As String
@@ -56,20 +54,45 @@ Public Class OutputTests
         End Try
     End Sub
 
+    ''' <summary>Daten → Tabelle Seitenansicht: the number of pages that its preview made.</summary>
+    Private Shared Function PreviewPages(main As Form1) As Integer
+        Dim pages As Integer = -1
+        WithAnswers(Sub() main.BT_PagePreview.PerformClick(),
+                    Sub(window)
+                        Dim preview As PrintPreviewControl = CType(window, PrintPreviewDialog).PrintPreviewControl
+                        preview.Refresh()
+                        ' Mono's preview control keeps the pages it made in page_infos.
+                        Dim made = CType(GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(preview), Printing.PreviewPageInfo())
+                        pages = If(made Is Nothing, -1, made.Length)
+                        window.Close()
+                    End Sub)
+        Return pages
+    End Function
+
+    ''' <summary>The jobs that CUPS holds or has printed.</summary>
+    Private Shared Function PrinterJobs() As Integer
+        Using lpstat As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim jobs As Integer = lpstat.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+            lpstat.WaitForExit()
+            Return jobs
+        End Using
+    End Function
+
     <Fact>
-    Public Sub PrintRunsOverAsManyPagesAsTheRecordsNeed()
+    Public Sub PreviewAndPrintEachWorkAfterTheOtherAndRunOverAsManyPagesAsTheRecordsNeed()
         Dim main As Form1 = ShownMainWindow()
         For i As Integer = 1 To 60
             Form1.DataTable_DT1.Rows.Add(Now, "User1", "Test", "", "A" & i)
         Next
-        Dim preview As New PreviewPrintController
-        main.PrintDocument1.PrintController = preview
-        main.PrintDocument1.Print()
-        Assert.Equal(2, preview.GetPreviewPageInfo().Length)
+        Assert.Equal(2, PreviewPages(main))
+
+        Dim jobs As Integer = PrinterJobs()
+        WithAnswers(Sub() main.BT_TablePrint.PerformClick(), Press("OK"))
+        Assert.Equal(jobs + 1, PrinterJobs())
 
         Form1.DataTable_DT1.Rows.Clear()
-        main.PrintDocument1.Print()
-        Assert.Single(preview.GetPreviewPageInfo())
+        Assert.Equal(1, PreviewPages(main))
+        Assert.Equal(jobs + 1, PrinterJobs())
     End Sub
 
 End Class

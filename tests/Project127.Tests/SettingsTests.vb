@@ -20,6 +20,8 @@ Public Class SettingsTests
         Dim savedIni As String = Form1.gb_FileConfigName
         Form1.gb_FileConfigName = Path.Combine(Path.GetTempPath(), "BDEProject127-test.ini")
         File.Delete(Form1.gb_FileConfigName)
+        main.TextBoxX_F1.Text = "X1"
+        main.TextBoxX_F6.Text = "G7"
         Try
             WithAnswers(Sub() main.BT_Setup.PerformClick(),
                         Sub(window)
@@ -34,6 +36,8 @@ Public Class SettingsTests
                         End Sub)
             Assert.Equal("Auftrag Nr", main.Label_F1.Text)
             Assert.False(main.TextBoxX_F6.Enabled)
+            Assert.Equal("", main.TextBoxX_F6.Text)
+            Assert.Equal("X1", main.TextBoxX_F1.Text)
             Assert.Equal("Pause", main.ButtonX2.Text)
 
             Form1.HoldValues_F3 = False
@@ -57,6 +61,7 @@ Public Class SettingsTests
             main.F1.HeaderText = Class1.t_DefF1
             main.F6.Visible = True
             main.ButtonX2.Text = ""
+            main.TextBoxX_F1.Text = ""
             main.CheckLabels()
         End Try
     End Sub
@@ -127,16 +132,24 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub InfoShowsTheVersionAndNoProductIdWithoutLicence()
+    Public Sub InfoShowsTheVersionAndNoProductIdWithoutLicenceAndItsLinkGoesToTheOpener()
         Dim main As Form1 = ShownMainWindow()
         Dim shown As String = Nothing
-        WithAnswers(Sub() main.BT_Info.PerformClick(),
-                    Sub(window)
-                        Dim about As FormAbout = CType(window, FormAbout)
-                        shown = about.TBVersion.Text & "|" & about.TBS1.Text & about.TBS2.Text & about.TBS3.Text & about.TBS4.Text
-                        Press("Exit")(window)
-                    End Sub)
+        Dim opened As String = OpenedByDesktop(
+            Sub() WithAnswers(Sub() main.BT_Info.PerformClick(),
+                              Sub(window)
+                                  Dim about As FormAbout = CType(window, FormAbout)
+                                  shown = about.TBVersion.Text & "|" & about.TBS1.Text & about.TBS2.Text & about.TBS3.Text & about.TBS4.Text
+                                  Try
+                                      ' The click as the link label raises it (OnLinkClicked is protected).
+                                      GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(about.LinkLabel1, {New LinkLabelLinkClickedEventArgs(about.LinkLabel1.Links(0))})
+                                  Finally
+                                      Press("Exit")(window)
+                                  End Try
+                              End Sub))
         Assert.Equal("DE 0.0.4|", shown)
+        Assert.Equal(Class1.t_Website, opened)
+        Assert.True(main.Visible)
     End Sub
 
     <Fact>

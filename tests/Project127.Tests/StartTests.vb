@@ -64,23 +64,7 @@ Public Class StartTests
     <Fact>
     Public Sub OpenServicePathHandsTheIniFolderToTheDesktopOpener()
         Dim main As Form1 = ShownMainWindow()
-        Dim log As String = Path.GetTempFileName()
-        Dim savedPath As String = Environment.GetEnvironmentVariable("PATH")
-        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "desktop"))
-        Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & savedPath)
-        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
-        Try
-            main.BT_ServiceOpenIni.PerformClick()
-            For i As Integer = 1 To 50
-                If File.ReadAllText(log) <> "" Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Assert.Equal(Application.UserAppDataPath, File.ReadAllText(log).Trim())
-        Finally
-            Environment.SetEnvironmentVariable("PATH", savedPath)
-            Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Nothing)
-            File.Delete(log)
-        End Try
+        Assert.Equal(Application.UserAppDataPath, OpenedByDesktop(Sub() main.BT_ServiceOpenIni.PerformClick()))
     End Sub
 
 End Class
