@@ -71,7 +71,7 @@ Module AE_Secure
     Sub SetDataSet(ByVal file__1 As String, ByVal ds As DataSet, ByVal key As String)
         Dim par As Rijndael = Rijndael.Create
         par.IV = Encoding.ASCII.GetBytes("qwert".PadRight(16, "x"c))
-        par.Key = Encoding.ASCII.GetBytes(key.PadRight(16, "x"c)) 'use user Pass word and make it 16 bytes (for 128 bit encryption)
+        par.Key = Encoding.ASCII.GetBytes(key.PadRight(16, "x"c).Substring(0, 16)) 'use user Pass word and make it 16 bytes (for 128 bit encryption)
         par.Padding = PaddingMode.Zeros
 
         IO.File.Delete(file__1)

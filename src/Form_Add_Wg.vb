@@ -64,6 +64,7 @@ Public Class Form_Add_Wg
             ' Empty input is added as an empty entry.
             ListBox1.Items.Add(myInputForm.TextBoxX1.Text)
         End If
+        myInputForm.Dispose()
         LabelItem_Count.Text = ListBox1.Items.Count.ToString
     End Sub
 
@@ -96,6 +97,7 @@ Public Class Form_Add_Wg
             ' its old index.
             ListBox1.Items.Add(myInputForm.TextBoxX1.Text)
         End If
+        myInputForm.Dispose()
     End Sub
 
     Private Sub ButtonItem_Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_Del.Click

@@ -172,4 +172,21 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub DataSetIsSavedEncryptedWithAPasswordLongerThanItsKey()
+        Dim target As String = Path.GetTempFileName()
+        Dim ds As New DataSet("DS")
+        ds.Tables.Add("T").Columns.Add("F1")
+        ds.Tables("T").Rows.Add("A1")
+        AE_Secure.SetDataSet(target, ds, "password-17-chars")
+
+        Dim cipher As New System.Security.Cryptography.RijndaelManaged With {.Padding = System.Security.Cryptography.PaddingMode.Zeros}
+        Dim ascii As System.Text.Encoding = System.Text.Encoding.ASCII
+        Dim decryptor = cipher.CreateDecryptor(ascii.GetBytes("password-17-char"), ascii.GetBytes("qwertxxxxxxxxxxx"))
+        Using reader As New StreamReader(New System.Security.Cryptography.CryptoStream(File.OpenRead(target), decryptor, System.Security.Cryptography.CryptoStreamMode.Read))
+            Assert.Contains("<F1>A1</F1>", reader.ReadToEnd())
+        End Using
+        File.Delete(target)
+    End Sub
+
 End Class
