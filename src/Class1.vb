@@ -68,15 +68,15 @@ Module AE_Secure
         Return returnString
     End Function
 
-    Sub SetDataSet(ByVal file__1 As String, ByVal ds As DataSet, ByVal key As String)
+    Sub SetDataSet(ByVal fileName As String, ByVal ds As DataSet, ByVal key As String)
         Dim par As Rijndael = Rijndael.Create
         par.IV = Encoding.ASCII.GetBytes("qwert".PadRight(16, "x"c))
         par.Key = Encoding.ASCII.GetBytes(key.PadRight(16, "x"c).Substring(0, 16)) 'use user Pass word and make it 16 bytes (for 128 bit encryption)
         par.Padding = PaddingMode.Zeros
 
-        IO.File.Delete(file__1)
+        IO.File.Delete(fileName)
 
-        Using fs As New IO.FileStream(file__1, IO.FileMode.OpenOrCreate)
+        Using fs As New IO.FileStream(fileName, IO.FileMode.OpenOrCreate)
             Using cs As New CryptoStream(fs, par.CreateEncryptor, CryptoStreamMode.Write)
 
                 ds.WriteXml(cs)

@@ -141,7 +141,7 @@ Public Class Form3_Setup
     ''' SaveINIValues reads only Form1's fields and buttons, not this dialog's controls. If the
     ''' Form1 assignments moved after the save, the file would hold the old values.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
         ' Vars for TABLE
         For Each rowMember As DataGridViewRow In dgvKonfig.Rows
             Dim ColumnInternalName As String = rowMember.Cells("col_FieldName").Value.ToString

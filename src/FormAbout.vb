@@ -27,7 +27,7 @@ Public Class FormAbout
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX_Exit.Click
+    Private Sub ButtonX_Exit_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX_Exit.Click
         Me.Close()
     End Sub
 

@@ -74,8 +74,8 @@ Public Class Form_SQL1
             ListBox1.Items.Clear()
             ' Blank lines are dropped here, although the load loop keeps them, so saving also
             ' removes blank lines from the file.
-            For osz As Integer = 0 To MyForm.TextBox1.Lines.Length - 1
-                If (Not String.IsNullOrEmpty(MyForm.TextBox1.Lines(osz))) Then ListBox1.Items.Add(MyForm.TextBox1.Lines(osz))
+            For i As Integer = 0 To MyForm.TextBox1.Lines.Length - 1
+                If (Not String.IsNullOrEmpty(MyForm.TextBox1.Lines(i))) Then ListBox1.Items.Add(MyForm.TextBox1.Lines(i))
             Next
             If MyForm.CheckBox_Save.Checked Then
                 ' An emptied list is never written, so clearing every line leaves the file's
