@@ -74,18 +74,15 @@ Partial Public Class Form1
     Public Shared SQLFieldname_NUM4 As String = ""
 
     'Dataset
-    Private Shared _TableInput1 As Object = "Table1"
     ''' <summary>
-    ''' Shared initializers run in declaration order, so DataSet_DS1 and _TableInput1 must stay
-    ''' above DataTable_DT1. Moved below it, either would still be Nothing when Tables.Add runs.
+    ''' Shared initializers run in declaration order, so DataSet_DS1 must stay above DataTable_DT1.
+    ''' Moved below it, it would still be Nothing when Tables.Add runs.
     ''' </summary>
     Public Shared DataSet_DS1 As New DataSet
     ''' <summary>
-    ''' Because _TableInput1 is typed Object, the Add overload is picked at run time from the value
-    ''' it holds, a String here, so the table is named "Table1". Being Shared, this one table is
-    ''' common to every Form1 instance.
+    ''' The table is named "Table1". Being Shared, this one table is common to every Form1 instance.
     ''' </summary>
-    Public Shared DataTable_DT1 As DataTable = DataSet_DS1.Tables.Add(_TableInput1)
+    Public Shared DataTable_DT1 As DataTable = DataSet_DS1.Tables.Add("Table1")
     'Erfassungstyp List
     Public Shared GBListeTaetigkeiten As New System.Collections.Specialized.StringCollection()
 

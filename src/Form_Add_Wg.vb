@@ -2,13 +2,9 @@ Public Class Form_Add_Wg
     Public FileName_Show As String
     Private Sub Form_Add_Wg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ButtonItem_File.Text = "Datei"
-        Dim Item As String
-        Dim enumStrings As Specialized.StringEnumerator = Form1.GBListeTaetigkeiten.GetEnumerator
-
-        While enumStrings.MoveNext
-            Item = enumStrings.Current
+        For Each Item As String In Form1.GBListeTaetigkeiten
             Me.ListBox1.Items.Add(Item)
-        End While
+        Next
         LabelItem_Count.Text = ListBox1.Items.Count.ToString
 
         LB_FileInfo.Text = FileName_Show

@@ -90,7 +90,7 @@ Public Class Form_Input_Box
     Private Sub TextBoxX1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX1.KeyPress
         Select Case e.KeyChar
             ' Enter confirms like the OK button, but only while TextBoxX1 has focus.
-            Case Chr(13)
+            Case ControlChars.Cr
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 Me.Close()
         End Select
